@@ -297,6 +297,7 @@ Module GLOBALS_Renamed
     Public Const VGA As Short = 0
     Public Const SVGA As Short = 1
     Public Const XGA As Short = 2
+    Public Const SM_CXSCREEN As Short = 0
 
     Public fScalefactor As Single
 
@@ -342,7 +343,21 @@ Module GLOBALS_Renamed
     Public Declare Function GlobalUnlock Lib "kernel32" (ByVal hMem As Integer) As Integer
     Public Declare Function lstrcpy Lib "kernel32" Alias "lstrcpyA" (ByVal lpString1 As String, ByVal lpString2 As String) As Integer
 
-    Public Declare Function GetSystemMetrics Lib "User32" (ByVal nIndex As Integer) As Integer
+    ''' <summary>
+    ''' Answers the metrics the code asks for from the primary screen, as User32 did: 0
+    ''' (SM_CXSCREEN) the screen width, 16 and 17 the working area's width and height.
+    ''' </summary>
+    Public Function GetSystemMetrics(ByVal nIndex As Integer) As Integer
+        Select Case nIndex
+            Case SM_CXSCREEN
+                Return Screen.PrimaryScreen.Bounds.Width
+            Case 16
+                Return Screen.PrimaryScreen.WorkingArea.Width
+            Case 17
+                Return Screen.PrimaryScreen.WorkingArea.Height
+        End Select
+        Return 0
+    End Function
 
     ''' <summary>
     ''' This instance is created when the module is first used and is then shared by every caller.
