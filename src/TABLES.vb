@@ -131,6 +131,9 @@ Module TABLES
 		'*******************
 		subFillText_VehicleAxle()
 
+		'clear old
+		frmVehAxle.DefInstance.lstAxleNo.Items.Clear()
+
 		' 10 is also the value used by subDel_VehAxle_Rec when it reloads the axle list.
 		ok = fnInitiateTabVehAxle(10)
 		If ok = True Then
