@@ -92,6 +92,9 @@ Module BRAKESPE
             Cursor.Current = Cursors.Default
             frmBrakeSpec.DefInstance.Hide()
             frmBromSta.DefInstance.Hide()
+            ' The program is being left and no form is shown any more, so it ends here, as
+            ' subNO_PrintBrakeSpec does.
+            End
         End If
     End Sub
 

@@ -514,6 +514,10 @@ Friend Class clsPrint
                 ' when the preview is sent to the printer.
                 PageNo = 1
 
+            Case 4
+                ' The specification sheet alone, for subPrintMain_Spec.
+                subPrintMM(RegNoVeh, RegNoTra, ev.Graphics)
+
         End Select
 
         Cursor.Current = System.Windows.Forms.Cursors.Default
@@ -648,7 +652,42 @@ Friend Class clsPrint
         PrintText(fontName, fontSize, False, True, Trim(globarrstrInfoTexts(58)), graObj)
 	End Sub
 	
+    ''' <summary>
+    ''' Prints the specification sheet alone, through the same printer dialog and preview as
+    ''' PrintMain_Graph. The sheet reads frmRegDescr, so what was typed on frmBrakeSpec is copied
+    ''' there first.
+    ''' </summary>
     Public Sub subPrintMain_Spec(ByVal strRegNo_Veh As String, ByVal strRegNo_Tra As String)
+        Dim printer As New System.Windows.Forms.PrintDialog
+        Dim pDocument As New System.Drawing.Printing.PrintDocument
+
+        RegNoVeh = strRegNo_Veh
+        RegNoTra = strRegNo_Tra
+        frmRegDescr.DefInstance.tbCustomer.Text = frmBrakeSpec.DefInstance.tbCustomer.Text
+        frmRegDescr.DefInstance.tbIssuer.Text = frmBrakeSpec.DefInstance.tbIssuer.Text
+        frmRegDescr.DefInstance.tbDate.Text = frmBrakeSpec.DefInstance.tbDate.Text
+        frmRegDescr.DefInstance.tbRegNo.Text = frmBrakeSpec.DefInstance.tbRegNo.Text
+        frmRegDescr.DefInstance.tbChassino.Text = frmBrakeSpec.DefInstance.tbChassino.Text
+        frmRegDescr.DefInstance.tbRegNoTra.Text = frmBrakeSpec.DefInstance.tbRegNoTra.Text
+        frmRegDescr.DefInstance.tbChassinoTra.Text = frmBrakeSpec.DefInstance.tbChassinoTra.Text
+        frmRegDescr.DefInstance.chkLKV.CheckState = frmBrakeSpec.DefInstance.chkLKV.CheckState
+        frmRegDescr.DefInstance.chkRvent.CheckState = frmBrakeSpec.DefInstance.chkRvent.CheckState
+        frmRegDescr.DefInstance.chkPilot.CheckState = frmBrakeSpec.DefInstance.chkPilot.CheckState
+        frmRegDescr.DefInstance.chkLKVTra.CheckState = frmBrakeSpec.DefInstance.chkLKVTra.CheckState
+
+        printer.Document = pDocument
+        If printer.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            pDocument.DefaultPageSettings.Margins.Left = 50
+            pDocument.DefaultPageSettings.Margins.Top = 50
+            ' Page 4 of pDocument_PrintPage is the sheet alone; it stays 4, so a print from the
+            ' preview renders the sheet again.
+            PageNo = 4
+            AddHandler pDocument.PrintPage, AddressOf pDocument_PrintPage
+            Dim MyPrintPreviewDialog As New System.Windows.Forms.PrintPreviewDialog
+
+            MyPrintPreviewDialog.Document = pDocument
+            MyPrintPreviewDialog.ShowDialog()
+        End If
     End Sub
 	''' <summary>
 	''' Renders page 3, the specification sheet. The text cursor is reset to the top left first

@@ -58,6 +58,9 @@ Friend Class frmBrakeSpec
             frmBromSta.DefInstance.Show()
         Else
             Me.Hide()
+            ' The program is being left and no form is shown any more, so it ends here, as
+            ' subNO_PrintBrakeSpec does.
+            End
 
         End If
 

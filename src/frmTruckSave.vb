@@ -27,15 +27,10 @@ Friend Class frmTruckSave
 	End Property
 
     Private Sub cmdExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Click
-        ' When globn_SavePrint is zero, End stops the whole program at once; otherwise control
-        ' returns to frmBromSta.
-        If globn_SavePrint = 0 Then
-            End
-        Else
-            frmBromSta.DefInstance.Show()
-            ' Hiding keeps this instance alive for DefInstance to hand back later.
-            Me.Hide()
-        End If
+        ' Leaving without saving goes on to the question whether to print the brake
+        ' specification; its No returns to frmBromSta, or ends the program when globn_SavePrint
+        ' is zero.
+        Call subExit_Click_TruckSave()
     End Sub
 
     Private Sub cmdExit_Enter(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Enter
