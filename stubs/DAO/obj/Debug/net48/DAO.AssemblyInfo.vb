@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("DAO"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+16cd3350e6b27bcebef01a4dce58520af8bf8f7f"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+faae5ea5adde11f6dd0d1c5a7e6d3b981db2b4ae"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("DAO"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("DAO"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
