@@ -63,7 +63,7 @@ Module CHANGE
 			frmChangTrail.DefInstance.lstAxle.Focus()
 			' ShowDialog blocks until frmChangTrail is hidden or closed, so the brake power screen
 			' shown above stays behind it.
-			frmChangTrail.DefInstance.ShowDialog()
+			UTIL.subShowDialog(frmChangTrail.DefInstance)
 		Else
 			' nHighestNum_Tra is 0 when the last trailer read found no element records. The axle
 			' list is then not opened.
@@ -123,7 +123,7 @@ Module CHANGE
 			End If
 			frmChangVehicle.DefInstance.lstAxle.Focus()
 			' ShowDialog blocks until frmChangVehicle is hidden or closed.
-			frmChangVehicle.DefInstance.ShowDialog()
+			UTIL.subShowDialog(frmChangVehicle.DefInstance)
 			System.Windows.Forms.Application.DoEvents()
 		Else
 			' nHighestNumber is 0 when the last vehicle read found no element records. The axle
@@ -155,7 +155,7 @@ Module CHANGE
 		subFill_Text_Change()
 		'-- set mousepointer
 		Cursor.Current = System.Windows.Forms.Cursors.Default
-		frmChange.DefInstance.ShowDialog()
+		UTIL.subShowDialog(frmChange.DefInstance)
 	
 	End Sub
 	'********************************************************************************************
@@ -335,7 +335,7 @@ Module CHANGE
 			Cursor.Current = System.Windows.Forms.Cursors.Default
 			' ShowDialog blocks, and the code after it runs only once the fetch form is hidden or
 			' closed.
-			frmFetchTruck.DefInstance.ShowDialog()
+			UTIL.subShowDialog(frmFetchTruck.DefInstance)
 		Else
 			Msg = globarrstrInfoTexts(175) & "  Files table "
 			MessageBox.Show(Msg, " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -586,7 +586,7 @@ Module CHANGE
 			' DoEvents lets the hide take effect on screen before the modal brake axle dialog
 			' opens.
 			System.Windows.Forms.Application.DoEvents()
-			frmBrakeAxle.DefInstance.ShowDialog()
+			UTIL.subShowDialog(frmBrakeAxle.DefInstance)
 		End If
 		System.Windows.Forms.Application.DoEvents()
 
@@ -613,7 +613,7 @@ Module CHANGE
 		'-- set mousepointer
 		Cursor.Current = System.Windows.Forms.Cursors.Default
 		' ShowDialog blocks, so frmChangTrail is hidden only after the weight dialog closes.
-		frmWeightTra.DefInstance.ShowDialog()
+		UTIL.subShowDialog(frmWeightTra.DefInstance)
 		frmChangTrail.DefInstance.Hide()
 	End Sub
 	'********************************************************************************************
@@ -639,7 +639,7 @@ Module CHANGE
 		'-- set mousepointer
 		Cursor.Current = System.Windows.Forms.Cursors.Default
 		' ShowDialog blocks, so frmChangVehicle is hidden only after the weight dialog closes.
-		frmWeight.DefInstance.ShowDialog()
+		UTIL.subShowDialog(frmWeight.DefInstance)
 		frmChangVehicle.DefInstance.Hide()
 	End Sub
 	'********************************************************************************************
@@ -935,7 +935,7 @@ Main:
 				ElseIf nDirection = 7 Then 
 				End If
 				frmChangTrail.DefInstance.Hide()
-				frmBrakeTra.DefInstance.ShowDialog()
+				UTIL.subShowDialog(frmBrakeTra.DefInstance)
 			Else
 				' This failure also ends the program after the message, not only this screen.
 				Msg = globarrstrInfoTexts(175) & " brake table. Program terminated."

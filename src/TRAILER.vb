@@ -457,7 +457,7 @@ Module TRAILER
                 frmWeightTra.DefInstance.tbWeight.Text = ""
                 ' Modal, so the brake form is hidden only after the weight dialog closes, by which
                 ' time the retardation has been worked out.
-                frmWeightTra.DefInstance.ShowDialog()
+                UTIL.subShowDialog(frmWeightTra.DefInstance)
                 frmBrakeTra.DefInstance.Timer1.Enabled = False
                 frmBrakeTra.DefInstance.Hide()
             End If

@@ -897,7 +897,7 @@ Module VEHICLE
 			' Cleared so that fnCheckWeight rejects an untouched box. ShowDialog blocks until the
 			' weight dialog closes, and only then is frmBrakeAxle hidden.
 			frmWeight.DefInstance.tbWeight.Text = ""
-			frmWeight.DefInstance.ShowDialog()
+			UTIL.subShowDialog(frmWeight.DefInstance)
 			frmBrakeAxle.DefInstance.Timer1.Enabled = False
 			frmBrakeAxle.DefInstance.Hide()
 		End If

@@ -251,4 +251,16 @@ Module UTIL
 
     End Function
 
+    ''' <summary>
+    ''' Shows a form as a dialog. The dialogs end by hiding themselves, and under Mono that leaves
+    ''' the forms the dialog disabled still disabled, so those are enabled again afterwards.
+    ''' </summary>
+    Public Sub subShowDialog(ByVal frmForm As Form)
+        Dim enabledForms As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Enabled).ToList()
+        frmForm.ShowDialog()
+        For Each frmEnabled As Form In enabledForms
+            frmEnabled.Enabled = True
+        Next
+    End Sub
+
 End Module

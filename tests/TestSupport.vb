@@ -1,6 +1,7 @@
 ''' <summary>
-''' What the tests share: the program started once through its own start form, and modal dialogs
-''' (message boxes, the printer dialog, the preview) answered while a step runs.
+''' What the tests share: the program started once through its own start form, modal dialogs
+''' (message boxes, weight dialogs, the printer dialog, the preview) answered while a step runs,
+''' and a vehicle and a trailer entered through the program's own forms.
 ''' </summary>
 Module TestSupport
 
@@ -13,19 +14,29 @@ Module TestSupport
         Return main
     End Function
 
-    ''' <summary>Runs a step; every modal dialog it opens is answered in turn with the given
-    ''' results (OK when they run out). Returns the texts the dialogs showed.</summary>
-    Public Function Answering(ByVal stepToRun As Action, ByVal ParamArray answers() As DialogResult) As List(Of String)
+    ''' <summary>An answer that closes a message box or dialog with the given result.</summary>
+    Public Function Reply(ByVal result As DialogResult) As Action(Of Form)
+        Return Sub(f) f.DialogResult = result
+    End Function
+
+    ''' <summary>Runs a step; each modal form it opens is handed in turn to the next answer (OK
+    ''' when they run out). A form stays in hand until its answer returns, so a message box that
+    ''' the answer opens gets the following answer. Returns the texts the modal forms showed.</summary>
+    Public Function Answering(ByVal stepToRun As Action, ByVal ParamArray answers() As Action(Of Form)) As List(Of String)
         Dim shown As New List(Of String)
+        Dim inHand As New List(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.Modal AndAlso f.Visible Then
-                                           Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                           shown.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
-                                           f.DialogResult = If(shown.Count <= answers.Length, answers(shown.Count - 1), DialogResult.OK)
-                                       End If
-                                   Next
+                                   Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not inHand.Contains(x))
+                                   If f Is Nothing Then Return
+                                   Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                   shown.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                                   inHand.Add(f)
+                                   Try
+                                       If shown.Count <= answers.Length Then answers(shown.Count - 1)(f) Else f.DialogResult = DialogResult.OK
+                                   Finally
+                                       inHand.Remove(f)
+                                   End Try
                                End Sub
         timer.Start()
         Try
@@ -37,5 +48,61 @@ Module TestSupport
         End Try
         Return shown
     End Function
+
+    ''' <summary>An answer for a weight dialog: types the weight and presses Continue.</summary>
+    Public Function TypeWeight(ByVal weight As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim box As TextBox = CType(f.Controls.Find("tbWeight", True)(0), TextBox)
+                   box.Text = weight
+                   CType(f.Controls.Find("cmdContinue", True)(0), Button).PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>The row of a list whose text, trimmed, is the given one.</summary>
+    Public Function IndexOf(ByVal list As ListBox, ByVal text As String) As Integer
+        For i As Integer = 0 To list.Items.Count - 1
+            If Trim(list.Items(i).ToString()) = text Then Return i
+        Next
+        Throw New ArgumentException(text & " is not in " & list.Name)
+    End Function
+
+    ''' <summary>Main window Vehicle: product, axle configuration, per axle a brake row and a
+    ''' tyre (indexes into frmBrakeAxle's lists), then the weight in tonnes.</summary>
+    Public Sub EnterVehicle(ByVal product As String, ByVal configuration As String, ByVal brakeRows() As Integer, ByVal tyreRows() As Integer, ByVal weight As String)
+        MainWindow().cmdVehicle.PerformClick()
+        Dim choice As frmVehicleType = frmVehicleType.DefInstance
+        choice.lstProd.SelectedIndex = IndexOf(choice.lstProd, product)
+        choice.lstAxleNo.SelectedIndex = IndexOf(choice.lstAxleNo, configuration)
+        choice.cmdContinue.PerformClick()
+        For axle As Integer = 0 To brakeRows.Length - 1
+            Dim brakes As frmBrakeAxle = frmBrakeAxle.DefInstance
+            brakes.lstBrDiam.SelectedIndex = brakeRows(axle)
+            brakes.lstRadie.SelectedIndex = tyreRows(axle)
+            If axle < brakeRows.Length - 1 Then
+                brakes.cmdContinue.PerformClick()
+            Else
+                Answering(Sub() brakes.cmdContinue.PerformClick(), TypeWeight(weight))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Main window Trailer: number of axles, per axle a brake row and a tyre (indexes
+    ''' into frmBrakeTra's lists), then the weight in tonnes.</summary>
+    Public Sub EnterTrailer(ByVal brakeRows() As Integer, ByVal tyreRows() As Integer, ByVal weight As String)
+        MainWindow().cmdTrailer.PerformClick()
+        Dim axles As frmAxnoTra = frmAxnoTra.DefInstance
+        axles.lstAxno.SelectedIndex = IndexOf(axles.lstAxno, CStr(brakeRows.Length))
+        axles.cmdContinue.PerformClick()
+        For axle As Integer = 0 To brakeRows.Length - 1
+            Dim brakes As frmBrakeTra = frmBrakeTra.DefInstance
+            brakes.lstLever.SelectedIndex = brakeRows(axle)
+            brakes.lstRadie.SelectedIndex = tyreRows(axle)
+            If axle < brakeRows.Length - 1 Then
+                brakes.cmdContinue.PerformClick()
+            Else
+                Answering(Sub() brakes.cmdContinue.PerformClick(), TypeWeight(weight))
+            End If
+        Next
+    End Sub
 
 End Module
