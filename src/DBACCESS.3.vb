@@ -212,7 +212,7 @@ Partial Module DBACCESS
 			' opened twice.
 			If iOpen Then db_Brake.Close()
 			Dim strFolderPath As String = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Tech Tool\Toolbox\Brake\"
-			strDataBasePath = strFolderPath + "\" + "Brake" & ".MDB"
+			strDataBasePath = strFolderPath + "\" + "brake.mdb"
 			db_Brake = app.OpenDatabase(strDataBasePath, iExclusive, iReadOnly, ";pwd=<database password>")
 
 		Else

@@ -11,4 +11,4 @@ echo '<values><value name="Language" type="string">engGB</value></values>' > "$r
 db="/usr/share/Tech Tool/Toolbox/Brake"
 mkdir -p "$db"
 if [ "$1" = --fresh ]; then rm -rf "$db"/*; fi
-[ -n "$(find "$db" -maxdepth 1 -iname brake.mdb)" ] || cp "$top/src/Brake.MDB" "$db/Brake.MDB"
+[ -e "$db/brake.mdb" ] || cp "$top/src/Brake.MDB" "$db/brake.mdb"
