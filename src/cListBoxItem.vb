@@ -227,6 +227,17 @@ Module UTIL
 
         Next nMainCounter
 
+        ' Windows sizes a list's rows to its font, but Mono keeps the designer's ItemHeight, so the
+        ' rows of a scaled list are made as tall as its new font.
+        subFitListRows(frmForm)
+
+    End Sub
+
+    Private Sub subFitListRows(ByVal ctlParent As Control)
+        For Each ctlChild As Control In ctlParent.Controls
+            If TypeOf ctlChild Is ListBox Then CType(ctlChild, ListBox).ItemHeight = ctlChild.Font.Height
+            subFitListRows(ctlChild)
+        Next
     End Sub
 
 
