@@ -112,6 +112,7 @@ Module CHANGE
 			'-- Set mousepointer
 			Cursor.Current = System.Windows.Forms.Cursors.Default
 			If nDirection = 3 Then
+				frmChange.DefInstance.Hide()
 				frmEvaluate.DefInstance.Hide()
 				frmBrakePow.DefInstance.Show()
 				frmBrakePow.DefInstance.Activate()

@@ -264,11 +264,17 @@ Module UTIL
 
     ''' <summary>
     ''' Shows a form as a dialog. The dialogs end by hiding themselves, and under Mono that leaves
-    ''' the forms the dialog disabled still disabled, so those are enabled again afterwards.
+    ''' the forms the dialog disabled still disabled, so those are enabled again afterwards. Mono
+    ''' also disables the hidden forms, the dialog itself too when it was shown before with Show
+    ''' (frmBrakeAxle, frmBrakeTra), so the dialog is enabled before it opens and once it shows.
     ''' </summary>
     Public Sub subShowDialog(ByVal frmForm As Form)
         Dim enabledForms As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Enabled).ToList()
+        Dim enableShown As EventHandler = Sub(sender, e) If frmForm.Visible Then frmForm.Enabled = True
+        frmForm.Enabled = True
+        AddHandler frmForm.VisibleChanged, enableShown
         frmForm.ShowDialog()
+        RemoveHandler frmForm.VisibleChanged, enableShown
         For Each frmEnabled As Form In enabledForms
             frmEnabled.Enabled = True
         Next

@@ -450,11 +450,27 @@ Friend Class clsPrint
             Dim MyPrintPreviewDialog As New System.Windows.Forms.PrintPreviewDialog
 
             MyPrintPreviewDialog.Document = pDocument
+            For Each bar As System.Windows.Forms.ToolBar In MyPrintPreviewDialog.Controls.OfType(Of System.Windows.Forms.ToolBar)()
+                AddHandler bar.ButtonClick, AddressOf PreviewToolBar_ButtonClick
+            Next
             MyPrintPreviewDialog.ShowDialog()
 
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The Print button of Mono's preview (the first of its tool bar) prints nothing, and the
+    ''' preview leaves its own controller on the document, so the button sends the pages to the
+    ''' printer here. .NET's preview has no ToolBar, so nothing is added there.
+    ''' </summary>
+    Private Sub PreviewToolBar_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs)
+        Dim bar As System.Windows.Forms.ToolBar = sender
+        If bar.Buttons.IndexOf(e.Button) <> 0 Then Exit Sub
+        Dim pDocument As System.Drawing.Printing.PrintDocument = CType(bar.FindForm(), System.Windows.Forms.PrintPreviewDialog).Document
+        pDocument.PrintController = New System.Drawing.Printing.StandardPrintController
+        pDocument.Print()
     End Sub
 
     ''' <summary>
@@ -466,6 +482,13 @@ Friend Class clsPrint
         ' Taken from each page's MarginBounds, so every drawing call can offset by the margins.
         m_TopMargin = ev.MarginBounds.Top
         m_LeftMargin = ev.MarginBounds.Left
+        ' Mono's printer graphics puts text at positions read as points but lines in 1/100 inch, so
+        ' the text ran off the page. There the page is drawn in points scaled to 1/100 inch; the
+        ' text then prints 0.72 as large as in the preview.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not CType(sender, System.Drawing.Printing.PrintDocument).PrintController.IsPreview Then
+            ev.Graphics.PageUnit = System.Drawing.GraphicsUnit.Point
+            ev.Graphics.Transform = New System.Drawing.Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
+        End If
 
         Dim iLengthOfLine As Integer
         Dim sFontName As String
@@ -480,8 +503,9 @@ Friend Class clsPrint
         printing.DefInstance.Text = globarrstrInfoTexts(61)
         printing.DefInstance.Show()
 
-        ' Lets the status form paint before page rendering occupies the UI thread.
-        System.Windows.Forms.Application.DoEvents()
+        ' Paints the status form before page rendering occupies the UI thread. DoEvents here let
+        ' the preview start the document again inside this page, which crashed under Mono.
+        printing.DefInstance.Refresh()
 
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
         Select Case PageNo
@@ -686,6 +710,9 @@ Friend Class clsPrint
             Dim MyPrintPreviewDialog As New System.Windows.Forms.PrintPreviewDialog
 
             MyPrintPreviewDialog.Document = pDocument
+            For Each bar As System.Windows.Forms.ToolBar In MyPrintPreviewDialog.Controls.OfType(Of System.Windows.Forms.ToolBar)()
+                AddHandler bar.ButtonClick, AddressOf PreviewToolBar_ButtonClick
+            Next
             MyPrintPreviewDialog.ShowDialog()
         End If
     End Sub

@@ -85,16 +85,13 @@ Friend Class frmQuestionSave
 
     End Sub
 
-    Private Sub frmQuestionSave_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub frmQuestionSave_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load, MyBase.VisibleChanged
 
-        ' A choice with zero axles is disabled so it cannot be picked.
-        If globnDriver_AxleNo = 0 Then
-            chkVehicle.Enabled = False
-        End If
+        ' A choice with zero axles is disabled so it cannot be picked. The form is only hidden
+        ' between showings, so this runs each time it is shown, for what is entered by then.
+        chkVehicle.Enabled = globnDriver_AxleNo <> 0
 
-        If globnAxnoTra = 0 Then
-            chkTrailer.Enabled = False
-        End If
+        chkTrailer.Enabled = globnAxnoTra <> 0
 
         ' Maximizing happens on Load, after the constructor has resized the form.
         Me.WindowState = FormWindowState.Maximized
