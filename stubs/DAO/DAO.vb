@@ -197,8 +197,9 @@ Namespace DAO
         End Sub
 
         Public Sub Edit()
+            Dim current As DataRow = RowForField()
             editRow = table.NewRow()
-            editRow.ItemArray = RowForField().ItemArray
+            editRow.ItemArray = current.ItemArray
             adding = False
         End Sub
 
