@@ -20,31 +20,39 @@ Module TestSupport
     End Function
 
     ''' <summary>Runs a step; each modal form it opens is handed in turn to the next answer (OK
-    ''' when they run out). A form stays in hand until its answer returns, so a message box that
+    ''' when they run out). A form stays in hand until its answer returns, and a modal form that
     ''' the answer opens gets the following answer. Returns the texts the modal forms showed.</summary>
     Public Function Answering(ByVal stepToRun As Action, ByVal ParamArray answers() As Action(Of Form)) As List(Of String)
         Dim shown As New List(Of String)
         Dim inHand As New List(Of Form)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not inHand.Contains(x))
-                                   If f Is Nothing Then Return
-                                   Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                   shown.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
-                                   inHand.Add(f)
-                                   Try
-                                       If shown.Count <= answers.Length Then answers(shown.Count - 1)(f) Else f.DialogResult = DialogResult.OK
-                                   Finally
-                                       inHand.Remove(f)
-                                   End Try
-                               End Sub
-        timer.Start()
+        Dim watch As Func(Of Timer) = Nothing
+        watch = Function()
+                    ' Mono does not tick a timer again while its own tick runs, so every answer
+                    ' runs with a timer of its own watching for the forms it opens.
+                    Dim timer As New Timer With {.Interval = 50}
+                    AddHandler timer.Tick, Sub()
+                                               Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso Not inHand.Contains(x))
+                                               If f Is Nothing Then Return
+                                               Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                               shown.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                                               inHand.Add(f)
+                                               Dim inner As Timer = watch()
+                                               Try
+                                                   If shown.Count <= answers.Length Then answers(shown.Count - 1)(f) Else f.DialogResult = DialogResult.OK
+                                               Finally
+                                                   inner.Dispose()
+                                                   inHand.Remove(f)
+                                               End Try
+                                           End Sub
+                    timer.Start()
+                    Return timer
+                End Function
+        Dim outer As Timer = watch()
         Try
             stepToRun()
             Application.DoEvents()
         Finally
-            timer.Stop()
-            timer.Dispose()
+            outer.Dispose()
         End Try
         Return shown
     End Function
