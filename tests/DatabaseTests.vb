@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>The database rules the start and every job rest on: texts, language, the upgrade.</summary>
 Public Class DatabaseTests
 

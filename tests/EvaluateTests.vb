@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.IO
-
 ''' <summary>
 ''' Evaluate (law choice, verdict from law_limit), the graph of the law corridor and the curves, and
 ''' the printed three-page report, for a city 4x2 vehicle with a two-axle trailer.
@@ -17,14 +14,6 @@ Public Class EvaluateTests
     Private Shared Function WithinLaw(ByVal key As String, ByVal value As Single) As Boolean
         Return value >= LawLimit(key)(0) AndAlso value <= LawLimit(key)(1)
     End Function
-
-    ''' <summary>Vehicle city 4x2 (front 6.3 t and rear 10 t brakes) and a trailer with two 6.5 t
-    ''' axles, weights in tonnes; leaves the trailer's brake power form shown.</summary>
-    Private Shared Sub EnterVehicleAndTrailer(ByVal vehicleWeight As String, ByVal trailerWeight As String)
-        EnterVehicle("city", "4x2", {0, 2}, {0, 0}, vehicleWeight)
-        frmBrakePow.DefInstance.cmdExit.PerformClick()
-        EnterTrailer({0, 0}, {0, 0}, trailerWeight)
-    End Sub
 
     ''' <summary>Activated, as the window manager raises it when a form comes up (Xvfb has none);
     ''' frmEvaluate enables its Graph button and pressure list there.</summary>
@@ -199,30 +188,6 @@ Public Class EvaluateTests
         graph.cmdExit.PerformClick()
         frmEvaluate.DefInstance.cmdExit.PerformClick()
     End Sub
-
-    ''' <summary>Presses the preview's Print button (the first of its tool bar), then closes it.</summary>
-    Private Shared Sub PrintFromPreview(ByVal preview As Form)
-        Dim bar As ToolBar = preview.Controls.OfType(Of ToolBar)().First()
-        GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
-        preview.DialogResult = DialogResult.OK
-    End Sub
-
-    ''' <summary>The text of the printed PDF in /root/PDF, newer than the given time, that holds the
-    ''' given text; CUPS writes it shortly after the job.</summary>
-    Private Shared Function PrintedText(ByVal since As DateTime, ByVal holding As String) As String
-        For attempt As Integer = 1 To 60
-            If Directory.Exists("/root/PDF") Then
-                For Each pdf As String In Directory.GetFiles("/root/PDF", "*.pdf").Where(Function(f) File.GetLastWriteTimeUtc(f) >= since)
-                    Dim reader As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Dim text As String = reader.StandardOutput.ReadToEnd()
-                    reader.WaitForExit()
-                    If text.Contains(holding) Then Return text
-                Next
-            End If
-            Threading.Thread.Sleep(500)
-        Next
-        Throw New FileNotFoundException("No printed PDF holds " & holding)
-    End Function
 
     <Fact>
     Public Sub PrintFromTheGraphPrintsThreePagesWithWhatWasTypedAndTheResults()

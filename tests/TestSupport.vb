@@ -113,4 +113,36 @@ Module TestSupport
         Next
     End Sub
 
+    ''' <summary>Vehicle city 4x2 (front 6.3 t and rear 10 t brakes) and a trailer with two 6.5 t
+    ''' axles, weights in tonnes; leaves the trailer's brake power form shown.</summary>
+    Public Sub EnterVehicleAndTrailer(ByVal vehicleWeight As String, ByVal trailerWeight As String)
+        EnterVehicle("city", "4x2", {0, 2}, {0, 0}, vehicleWeight)
+        frmBrakePow.DefInstance.cmdExit.PerformClick()
+        EnterTrailer({0, 0}, {0, 0}, trailerWeight)
+    End Sub
+
+    ''' <summary>Presses the preview's Print button (the first of its tool bar), then closes it.</summary>
+    Public Sub PrintFromPreview(ByVal preview As Form)
+        Dim bar As ToolBar = preview.Controls.OfType(Of ToolBar)().First()
+        GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
+        preview.DialogResult = DialogResult.OK
+    End Sub
+
+    ''' <summary>The text of the printed PDF in /root/PDF, newer than the given time, that holds the
+    ''' given text; CUPS writes it shortly after the job.</summary>
+    Public Function PrintedText(ByVal since As DateTime, ByVal holding As String) As String
+        For attempt As Integer = 1 To 60
+            If Directory.Exists("/root/PDF") Then
+                For Each pdf As String In Directory.GetFiles("/root/PDF", "*.pdf").Where(Function(f) File.GetLastWriteTimeUtc(f) >= since)
+                    Dim reader As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    Dim text As String = reader.StandardOutput.ReadToEnd()
+                    reader.WaitForExit()
+                    If text.Contains(holding) Then Return text
+                Next
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Throw New FileNotFoundException("No printed PDF holds " & holding)
+    End Function
+
 End Module
