@@ -6,5 +6,5 @@ bash "$top/stubs/host.sh" --fresh
 bash "$top/stubs/printer.sh"
 dotnet build "$top/tests/Tests.vbproj" -c Release -nologo -v q
 export MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1024x768x24" mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
+timeout 1800 xvfb-run -a -s "-screen 0 1024x768x24" mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
   "$top/tests/bin/Release/net48/Tests.dll" -parallel none "$@"
