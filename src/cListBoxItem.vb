@@ -267,17 +267,32 @@ Module UTIL
     ''' the forms the dialog disabled still disabled, so those are enabled again afterwards. Mono
     ''' also disables the hidden forms, the dialog itself too when it was shown before with Show
     ''' (frmBrakeAxle, frmBrakeTra), so the dialog is enabled before it opens and once it shows.
+    ''' Windows then activates the form the dialog was opened from (the active one, or the one
+    ''' holding the focus where no window manager makes one active); Mono does not raise its
+    ''' Activated, so that is raised here.
     ''' </summary>
     Public Sub subShowDialog(ByVal frmForm As Form)
-        Dim enabledForms As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Enabled).ToList()
-        Dim enableShown As EventHandler = Sub(sender, e) If frmForm.Visible Then frmForm.Enabled = True
+        Dim listEnabled As New List(Of Form)
+        Dim frmBeneath As Form = Form.ActiveForm
+        For Each frmOpen As Form In Application.OpenForms
+            If frmOpen.Enabled Then listEnabled.Add(frmOpen)
+            If frmBeneath Is Nothing AndAlso frmOpen.ContainsFocus Then frmBeneath = frmOpen
+        Next
         frmForm.Enabled = True
-        AddHandler frmForm.VisibleChanged, enableShown
+        AddHandler frmForm.VisibleChanged, AddressOf subEnableShown
         frmForm.ShowDialog()
-        RemoveHandler frmForm.VisibleChanged, enableShown
-        For Each frmEnabled As Form In enabledForms
+        RemoveHandler frmForm.VisibleChanged, AddressOf subEnableShown
+        For Each frmEnabled As Form In listEnabled
             frmEnabled.Enabled = True
         Next
+        If frmBeneath IsNot Nothing AndAlso frmBeneath.Visible Then
+            GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmBeneath, New Object() {EventArgs.Empty})
+        End If
+    End Sub
+
+    Private Sub subEnableShown(ByVal eventSender As Object, ByVal eventArgs As EventArgs)
+        Dim frmShown As Form = eventSender
+        If frmShown.Visible Then frmShown.Enabled = True
     End Sub
 
 End Module

@@ -450,9 +450,7 @@ Friend Class clsPrint
             Dim MyPrintPreviewDialog As New System.Windows.Forms.PrintPreviewDialog
 
             MyPrintPreviewDialog.Document = pDocument
-            For Each bar As System.Windows.Forms.ToolBar In MyPrintPreviewDialog.Controls.OfType(Of System.Windows.Forms.ToolBar)()
-                AddHandler bar.ButtonClick, AddressOf PreviewToolBar_ButtonClick
-            Next
+            subReadyPreview(MyPrintPreviewDialog)
             MyPrintPreviewDialog.ShowDialog()
 
 
@@ -461,11 +459,24 @@ Friend Class clsPrint
     End Sub
 
     ''' <summary>
-    ''' The Print button of Mono's preview (the first of its tool bar) prints nothing, and the
-    ''' preview leaves its own controller on the document, so the button sends the pages to the
-    ''' printer here. .NET's preview has no ToolBar, so nothing is added there.
+    ''' Readies the preview for Mono. Its printer dialog, confirmed with its OK button, leaves a
+    ''' controller on the document that prints for real, and the preview kept it, so it printed at
+    ''' once and drew nothing; a plain controller lets the preview put its own. The preview's Print
+    ''' button (the first of its tool bar) printed nothing, so subPreviewToolBar_ButtonClick prints.
+    ''' .NET's preview has no ToolBar and puts its own controller in.
     ''' </summary>
-    Private Sub PreviewToolBar_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs)
+    Private Sub subReadyPreview(ByVal MyPrintPreviewDialog As System.Windows.Forms.PrintPreviewDialog)
+        MyPrintPreviewDialog.Document.PrintController = New System.Drawing.Printing.StandardPrintController
+        For Each ctlBar As System.Windows.Forms.Control In MyPrintPreviewDialog.Controls
+            If TypeOf ctlBar Is System.Windows.Forms.ToolBar Then AddHandler CType(ctlBar, System.Windows.Forms.ToolBar).ButtonClick, AddressOf subPreviewToolBar_ButtonClick
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The preview's Print button sends the pages to the printer. The preview leaves its own
+    ''' controller on the document, so a plain one is put in first.
+    ''' </summary>
+    Private Sub subPreviewToolBar_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs)
         Dim bar As System.Windows.Forms.ToolBar = sender
         If bar.Buttons.IndexOf(e.Button) <> 0 Then Exit Sub
         Dim pDocument As System.Drawing.Printing.PrintDocument = CType(bar.FindForm(), System.Windows.Forms.PrintPreviewDialog).Document
@@ -710,9 +721,7 @@ Friend Class clsPrint
             Dim MyPrintPreviewDialog As New System.Windows.Forms.PrintPreviewDialog
 
             MyPrintPreviewDialog.Document = pDocument
-            For Each bar As System.Windows.Forms.ToolBar In MyPrintPreviewDialog.Controls.OfType(Of System.Windows.Forms.ToolBar)()
-                AddHandler bar.ButtonClick, AddressOf PreviewToolBar_ButtonClick
-            Next
+            subReadyPreview(MyPrintPreviewDialog)
             MyPrintPreviewDialog.ShowDialog()
         End If
     End Sub

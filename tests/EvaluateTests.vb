@@ -205,11 +205,16 @@ Public Class EvaluateTests
         form.tbRegNoTra.Text = "TRL 456"
         form.tbCustomer.Text = customer
         form.tbIssuer.Text = "Berg workshop"
-        Dim since As DateTime = DateTime.UtcNow.AddSeconds(-1)
-        Dim shown As List(Of String) = Answering(Sub() form.cmdContinue.PerformClick(), Reply(DialogResult.OK), AddressOf PrintFromPreview)
-        Assert.Equal(2, shown.Count)
-
-        Dim printed As String = PrintedText(since, UCase(customer))
+        Dim earlier() As String = PrintedPdfs()
+        Dim seen As New List(Of Integer)
+        Assert.Equal(2, Answering(Sub() form.cmdContinue.PerformClick(), AddressOf PressOK, PrintFromPreview(earlier, seen)).Count)
+        ' Three pages shown and nothing printed before the preview's Print; one PDF after it.
+        Assert.Equal({3, 0}, seen)
+        Assert.True(form.Visible AndAlso form.Enabled)
+        Dim pdfs() As String = PrintedPdfs().Except(earlier).ToArray()
+        Assert.Single(pdfs)
+        Dim printed As String = PrintedText(pdfs(0))
+        Assert.Contains(UCase(customer), printed)
         Assert.Equal(3, printed.Count(Function(c) c = ChrW(12)))
         For Each expected As String In {"ABC 123", "city tractor", "TRL 456", "BERG WORKSHOP", UCase(globarrstrInfoTexts(71)),
                                         Format(arrgSumRet_200, "#0.00"), Format(arrgSumRet_450_Tra, "#0.00"), Format(arrgRet_60(4), "#0.00"),

@@ -54,10 +54,11 @@ Public Class SaveFetchTests
         Return String.Join(" | ", lists.Select(Function(l) String.Join(" ", l.Items.Cast(Of Object)()))) & " | " & form.lblMessage1.Text
     End Function
 
-    ''' <summary>frmEvaluate Fetch: chooses the file on frmFetchTruck and presses Continue; returns
-    ''' the description listed beside it.</summary>
+    ''' <summary>frmEvaluate Fetch (the click puts the focus on it): chooses the file on
+    ''' frmFetchTruck and presses Continue; returns the description listed beside it.</summary>
     Private Shared Function Fetch(ByVal fileName As String) As String
         Dim listed As String = Nothing
+        frmEvaluate.DefInstance.cmdFetch.Focus()
         Answering(Sub() frmEvaluate.DefInstance.cmdFetch.PerformClick(),
                   Sub(f)
                       Dim form As frmFetchTruck = CType(f, frmFetchTruck)
@@ -162,7 +163,10 @@ Public Class SaveFetchTests
         Evaluate()
         Assert.NotEqual(before, Figures())
 
+        ' As on frmEvaluate after the start: Graph waits for results, then Activated enables it.
+        frmEvaluate.DefInstance.cmdGraf.Enabled = False
         Assert.Equal("FETCH TRUCK", Trim(Fetch("FV 1.VEH")))
+        Assert.True(frmEvaluate.DefInstance.cmdGraf.Enabled)
         Assert.Equal("FETCH TRAILER", Trim(Fetch("FT 1.TRA")))
         Assert.True(frmEvaluate.DefInstance.Visible)
         Assert.False(frmFetchTruck.DefInstance.Visible)
@@ -189,10 +193,7 @@ Public Class SaveFetchTests
 
     ''' <summary>Runs xdotool with the given arguments on the tests' display and returns its lines.</summary>
     Private Shared Function XDoTool(ByVal arguments As String) As String()
-        Dim tool As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-        Dim output As String = tool.StandardOutput.ReadToEnd()
-        tool.WaitForExit()
-        Return output.Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+        Return Output("xdotool", arguments).Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
     <Fact>
@@ -230,9 +231,15 @@ Public Class SaveFetchTests
         Assert.Equal("BT 1", spec.tbRegNoTra.Text)
         Dim customer As String = "Customer " & Guid.NewGuid().ToString("N").Substring(0, 8)
         spec.tbCustomer.Text = customer
-        Dim since As DateTime = DateTime.UtcNow.AddSeconds(-1)
-        Assert.Equal(2, Answering(Sub() spec.cmdPrint.PerformClick(), Reply(DialogResult.OK), AddressOf PrintFromPreview).Count)
-        Dim printed As String = PrintedText(since, UCase(customer))
+        Dim earlier() As String = PrintedPdfs()
+        Dim seen As New List(Of Integer)
+        Assert.Equal(2, Answering(Sub() spec.cmdPrint.PerformClick(), AddressOf PressOK, PrintFromPreview(earlier, seen)).Count)
+        ' One page shown and nothing printed before the preview's Print; one PDF after it.
+        Assert.Equal({1, 0}, seen)
+        Dim pdfs() As String = PrintedPdfs().Except(earlier).ToArray()
+        Assert.Single(pdfs)
+        Dim printed As String = PrintedText(pdfs(0))
+        Assert.Contains(UCase(customer), printed)
         Assert.Contains("BS 1", printed)
         Assert.Contains("BT 1", printed)
         Assert.False(spec.Visible)

@@ -121,28 +121,53 @@ Module TestSupport
         EnterTrailer({0, 0}, {0, 0}, trailerWeight)
     End Sub
 
-    ''' <summary>Presses the preview's Print button (the first of its tool bar), then closes it.</summary>
-    Public Sub PrintFromPreview(ByVal preview As Form)
-        Dim bar As ToolBar = preview.Controls.OfType(Of ToolBar)().First()
-        GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
-        preview.DialogResult = DialogResult.OK
+    ''' <summary>Runs a tool and returns what it writes.</summary>
+    Public Function Output(ByVal tool As String, ByVal arguments As String) As String
+        Dim run As Process = Process.Start(New ProcessStartInfo(tool, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim text As String = run.StandardOutput.ReadToEnd()
+        run.WaitForExit()
+        Return text
+    End Function
+
+    ''' <summary>An answer for the printer dialog: presses its own OK button.</summary>
+    Public Sub PressOK(ByVal dialog As Form)
+        dialog.AcceptButton.PerformClick()
     End Sub
 
-    ''' <summary>The text of the printed PDF in /root/PDF, newer than the given time, that holds the
-    ''' given text; CUPS writes it shortly after the job.</summary>
-    Public Function PrintedText(ByVal since As DateTime, ByVal holding As String) As String
+    ''' <summary>An answer for the preview: once it has drawn, adds to seen the pages it shows and
+    ''' the PDFs printed besides the earlier ones, presses its Print button (the first of its tool
+    ''' bar) and closes it.</summary>
+    Public Function PrintFromPreview(ByVal earlier() As String, ByVal seen As List(Of Integer)) As Action(Of Form)
+        Return Sub(preview)
+                   Dim control As PrintPreviewControl = CType(preview, PrintPreviewDialog).PrintPreviewControl
+                   Dim pages As Array = Nothing
+                   For attempt As Integer = 1 To 40
+                       Application.DoEvents()
+                       pages = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(control)
+                       If pages IsNot Nothing Then Exit For
+                       Threading.Thread.Sleep(50)
+                   Next
+                   seen.Add(If(pages Is Nothing, 0, pages.Length))
+                   seen.Add(PrintedPdfs().Except(earlier).Count())
+                   Dim bar As ToolBar = preview.Controls.OfType(Of ToolBar)().First()
+                   GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
+                   preview.DialogResult = DialogResult.OK
+               End Sub
+    End Function
+
+    ''' <summary>The PDFs in /root/PDF, once CUPS has written every job sent to it.</summary>
+    Public Function PrintedPdfs() As String()
         For attempt As Integer = 1 To 60
-            If Directory.Exists("/root/PDF") Then
-                For Each pdf As String In Directory.GetFiles("/root/PDF", "*.pdf").Where(Function(f) File.GetLastWriteTimeUtc(f) >= since)
-                    Dim reader As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Dim text As String = reader.StandardOutput.ReadToEnd()
-                    reader.WaitForExit()
-                    If text.Contains(holding) Then Return text
-                Next
-            End If
+            If Output("lpstat", "-o") = "" Then Exit For
             Threading.Thread.Sleep(500)
         Next
-        Throw New FileNotFoundException("No printed PDF holds " & holding)
+        If Not Directory.Exists("/root/PDF") Then Return {}
+        Return Directory.GetFiles("/root/PDF", "*.pdf")
+    End Function
+
+    ''' <summary>The text of a printed PDF, pages ending in form feeds.</summary>
+    Public Function PrintedText(ByVal pdf As String) As String
+        Return Output("pdftotext", "-layout """ & pdf & """ -")
     End Function
 
 End Module
