@@ -459,11 +459,11 @@ Friend Class clsPrint
     End Sub
 
     ''' <summary>
-    ''' Readies the preview for Mono. Its printer dialog, confirmed with its OK button, leaves a
-    ''' controller on the document that prints for real, and the preview kept it, so it printed at
-    ''' once and drew nothing; a plain controller lets the preview put its own. The preview's Print
-    ''' button (the first of its tool bar) printed nothing, so subPreviewToolBar_ButtonClick prints.
-    ''' .NET's preview has no ToolBar and puts its own controller in.
+    ''' Readies a preview for Mono. Mono's printer dialog, confirmed with its OK button, leaves on
+    ''' the document a controller that prints for real, and Mono's preview kept it, so it printed at
+    ''' once and drew nothing; with a plain controller the preview puts its own in. Mono's preview
+    ''' also prints nothing from its Print button (the first of its tool bar), so
+    ''' subPreviewToolBar_ButtonClick prints there. .NET's preview has no ToolBar.
     ''' </summary>
     Private Sub subReadyPreview(ByVal MyPrintPreviewDialog As System.Windows.Forms.PrintPreviewDialog)
         MyPrintPreviewDialog.Document.PrintController = New System.Drawing.Printing.StandardPrintController
