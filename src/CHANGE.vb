@@ -148,7 +148,8 @@ Module CHANGE
 		'-- disable commandputtons if there are no brake elements entered
 		If globnAxnoTra = 0 Then
 			frmChange.DefInstance.cmdTrailer.Enabled = False
-		ElseIf globnDriver_AxleNo = 0 Then 
+		End If
+		If globnDriver_AxleNo = 0 Then
 			frmChange.DefInstance.cmdVehicle.Enabled = False
 		End If
 		'--------------------------------------------------------------------------------------------
@@ -715,6 +716,7 @@ Main:
 		' readers have no handler of their own.
 		nResult = SAVETRUC.FileErrors(Err.Number)
 		If nResult <> 0 Then
+			FileClose(nFileNum)
 		Else
 			' Resume runs the failing statement again, so a result of 0 from FileErrors means the
 			' same read or open is retried.
