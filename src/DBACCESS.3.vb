@@ -74,6 +74,7 @@ Partial Module DBACCESS
 	''' second call lists every driver again.
 	''' </summary>
 	Function fnGetTb_Vehicle_Driver(ByVal nFORM As Short) As Boolean
+		If tb_Vehicle_Driver IsNot Nothing Then tb_Vehicle_Driver.Close()
 		tb_Vehicle_Driver = db_Brake.OpenRecordset("Vehicle_Driver", DAO.RecordsetTypeEnum.dbOpenTable)
 		' Get the product names in the Driver table
 		Dim bStatus As Boolean
@@ -143,14 +144,17 @@ Partial Module DBACCESS
 							MessageBox.Show(Msg, " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
 							' With an unknown nFORM, the first row matching the ISO code ends the
 							' scan with False.
+							tb_Vehicle_Prodloc.Close()
 							Return False
 					End Select
 				End If
 				tb_Vehicle_Prodloc.MoveNext()
 			Loop
 
+			tb_Vehicle_Prodloc.Close()
 			Return True
 		Else
+			tb_Vehicle_Prodloc.Close()
 			Return False
 		End If
 
@@ -166,6 +170,7 @@ Partial Module DBACCESS
 		' Both arrays are sized 0..4 and filling starts at 1. Slot 0 stays empty, and at most four
 		' diameters fit per product and axle type.
 		ReDim arrstrSaveDiam_tum(4)
+		If tb_Vehicle_Brake_Diam IsNot Nothing Then tb_Vehicle_Brake_Diam.Close()
 		tb_Vehicle_Brake_Diam = db_Brake.OpenRecordset("Vehicle_Brake_Diam", DAO.RecordsetTypeEnum.dbOpenTable)
 		nIndBrakeDiam = 0
 
@@ -175,7 +180,7 @@ Partial Module DBACCESS
 				'UPGRADE_WARNING: Couldn't resolve default property of object tb_Vehicle_Brake_Diam.Fields(product_name).Value. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 				If tb_Vehicle_Brake_Diam.Fields("product_name").Value = strProduct Then
 					'UPGRADE_WARNING: Couldn't resolve default property of object tb_Vehicle_Brake_Diam.Fields(axle_type).Value. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-					If tb_Vehicle_Brake_Diam.Fields("axle_type").Value = arrstrType(nHighestNumber) Then
+					If tb_Vehicle_Brake_Diam.Fields("axle_type").Value = arrstrType(nHighestNumber) AndAlso nIndBrakeDiam < UBound(arrstrSaveDiam) Then
 						nIndBrakeDiam = nIndBrakeDiam + 1
 						'UPGRADE_WARNING: Str has been upgraded to support display formatting and return Locale-specific values. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6B35FFBC-C7C3-4B2E-8D2F-91D8AA444202"'
 						arrstrSaveDiam(nIndBrakeDiam) = Str(tb_Vehicle_Brake_Diam.Fields("brake_diam").Value)
@@ -255,6 +260,7 @@ Leave:
 		Dim tempString As String
 
 
+		If tb_Texts IsNot Nothing Then tb_Texts.Close()
 		tb_Texts = db_Brake.OpenRecordset("Texts", DAO.RecordsetTypeEnum.dbOpenTable)
 		tb_Texts.Index = "PrimaryKey"
 
