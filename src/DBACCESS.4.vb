@@ -196,6 +196,7 @@ Partial Module DBACCESS
         globarrstrInfoTexts(140) = fnReadTextEntry("T0000110", globstrISO939)
         globarrstrInfoTexts(141) = fnReadTextEntry("T2200000", globstrISO939)
         globarrstrInfoTexts(142) = fnReadTextEntry("T0000111", globstrISO939)
+        globarrstrInfoTexts(143) = fnReadTextEntry("T0000112", globstrISO939)
         globarrstrInfoTexts(144) = fnReadTextEntry("T0000113", globstrISO939)
         globarrstrInfoTexts(145) = fnReadTextEntry("T0000114", globstrISO939)
         globarrstrInfoTexts(146) = fnReadTextEntry("T0000115", globstrISO939)
