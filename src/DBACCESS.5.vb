@@ -258,7 +258,7 @@ Module DBACCESS
 			sngLever = CShort(Trim(frmTabTrailer.DefInstance.tbLever.Text))	' Lever
 
 			' Search Trailer_Brake
-			tb_Trailer_Brake.Seek ("=", strAxleTerm, sngBrakeDiam, sngBrakeCyl, sngLever, Trim(globstrISO939))
+			tb_Trailer_Brake.Seek ("=", strAxleTerm, sngBrakeDiam, sngBrakeCyl, sngLever, Trim(strISO939))
 			If (tb_Trailer_Brake.NoMatch) Then
 				tb_Trailer_Brake.AddNew
 				tb_Trailer_Brake.Fields ("axle_term").Value = UCase(Trim(frmTabTrailer.DefInstance.tbProd.Text))
