@@ -67,7 +67,7 @@ Partial Module DBACCESS
 			Else
 				Msg = globarrstrInfoTexts(159)
 				MessageBox.Show(Msg, " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-				frmTabTrailer.DefInstance.Activate()
+				frmTabTrailer.DefInstance.tbCyl.Focus()
 				fnCheckInputTabTrailer = False
 				Exit Function
 			End If
@@ -376,10 +376,9 @@ Partial Module DBACCESS
 		' here with text 159.
 		ls = frmVehAxle.DefInstance.tbNewAxleNo.Text
 		If IsNumeric(ls) = True Then
-			' CInt rounds to even. "7.4" becomes 7 and passes, while "7.5" becomes 8 and fails.
-			' Negative numbers pass. A value beyond the Integer range makes CInt throw instead of
-			' returning False.
-			If CInt(ls) < 8 Then
+			' Values below 7.5 pass, so "7.4" passes while "7.5" fails. Negative numbers pass. A
+			' value beyond the Integer range is compared as a Double and does not throw.
+			If CDbl(ls) < 7.5 Then
 				'ok
 			Else
 				' Text 157 followed by the limit 8. Focus is left where it was.
@@ -448,7 +447,7 @@ Partial Module DBACCESS
 			Else
 				Msg = globarrstrInfoTexts(159)
 				MessageBox.Show(Msg, " ", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-				frmTabVehicle.DefInstance.Activate()
+				frmTabVehicle.DefInstance.tbCyl.Focus()
 				fnCheckInputTabVehicle = False
 				Exit Function
 			End If
