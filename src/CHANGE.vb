@@ -489,33 +489,32 @@ Module CHANGE
 		' Item n is stored at index n+1, and index 0 stays unused. Each array has upper bound 5,
 		' so a list may hold at most five items; a sixth would index past the bound.
 		For n = 0 To frmEvaluate.DefInstance.lst5.Items.Count - 1
-			' Val reads the leading number and gives 0 for text without one, e.g. "12.5 bar" gives
-			' 12.5 and "abc" gives 0.
-			arrgRet_5(nHighestNum_Ret_5) = VB.Val(frmEvaluate.DefInstance.lst5.Items.Item(n).ToString)
+			' CSng reads the item with the current culture's decimal separator, as Format wrote it.
+			arrgRet_5(nHighestNum_Ret_5) = CSng(frmEvaluate.DefInstance.lst5.Items.Item(n).ToString)
 			nHighestNum_Ret_5 = nHighestNum_Ret_5 + 1
 		Next 
 		For n = 0 To frmEvaluate.DefInstance.lst10.Items.Count - 1
-			arrgRet_10(nHighestNum_Ret_10) = VB.Val(frmEvaluate.DefInstance.lst10.Items.Item(n).ToString)
+			arrgRet_10(nHighestNum_Ret_10) = CSng(frmEvaluate.DefInstance.lst10.Items.Item(n).ToString)
 			nHighestNum_Ret_10 = nHighestNum_Ret_10 + 1
 		Next 
 		For n = 0 To frmEvaluate.DefInstance.lst20.Items.Count - 1
-			arrgRet_20(nHighestNum_Ret_20) = VB.Val(frmEvaluate.DefInstance.lst20.Items.Item(n).ToString)
+			arrgRet_20(nHighestNum_Ret_20) = CSng(frmEvaluate.DefInstance.lst20.Items.Item(n).ToString)
 			nHighestNum_Ret_20 = nHighestNum_Ret_20 + 1
 		Next 
 		For n = 0 To frmEvaluate.DefInstance.lst30.Items.Count - 1
-			arrgRet_30(nHighestNum_Ret_30) = VB.Val(frmEvaluate.DefInstance.lst30.Items.Item(n).ToString)
+			arrgRet_30(nHighestNum_Ret_30) = CSng(frmEvaluate.DefInstance.lst30.Items.Item(n).ToString)
 			nHighestNum_Ret_30 = nHighestNum_Ret_30 + 1
 		Next 
 		For n = 0 To frmEvaluate.DefInstance.lst40.Items.Count - 1
-			arrgRet_40(nHighestNum_Ret_40) = VB.Val(frmEvaluate.DefInstance.lst40.Items.Item(n).ToString)
+			arrgRet_40(nHighestNum_Ret_40) = CSng(frmEvaluate.DefInstance.lst40.Items.Item(n).ToString)
 			nHighestNum_Ret_40 = nHighestNum_Ret_40 + 1
 		Next 
 		For n = 0 To frmEvaluate.DefInstance.lst50.Items.Count - 1
-			arrgRet_50(nHighestNum_Ret_50) = VB.Val(frmEvaluate.DefInstance.lst50.Items.Item(n).ToString)
+			arrgRet_50(nHighestNum_Ret_50) = CSng(frmEvaluate.DefInstance.lst50.Items.Item(n).ToString)
 			nHighestNum_Ret_50 = nHighestNum_Ret_50 + 1
 		Next 
 		For n = 0 To frmEvaluate.DefInstance.lst60.Items.Count - 1
-			arrgRet_60(nHighestNum_Ret_60) = VB.Val(frmEvaluate.DefInstance.lst60.Items.Item(n).ToString)
+			arrgRet_60(nHighestNum_Ret_60) = CSng(frmEvaluate.DefInstance.lst60.Items.Item(n).ToString)
 			nHighestNum_Ret_60 = nHighestNum_Ret_60 + 1
 		Next 
 

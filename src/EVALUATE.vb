@@ -15,7 +15,7 @@ Module EVALUATE
         fnCheck_VehSum_TraSum = True
         Select Case nPress_kPa
             Case 100
-                gDiff = gSumRet - Val(frmEvaluate.DefInstance.lstTrail.Items(0).ToString)
+                gDiff = gSumRet - CSng(frmEvaluate.DefInstance.lstTrail.Items(0).ToString)
                 If (gDiff >= -2 And gDiff <= 2) Then
                     ' A pass only clears Msg_Eval_Help. A failure replaces Msg_Eval instead of
                     ' appending, so when several pre-pressures fail only the last message remains.
@@ -28,7 +28,7 @@ Module EVALUATE
                 End If
 
             Case 200
-                gDiff = gSumRet - Val(frmEvaluate.DefInstance.lstTrail.Items(1).ToString)
+                gDiff = gSumRet - CSng(frmEvaluate.DefInstance.lstTrail.Items(1).ToString)
                 If (gDiff >= -2 And gDiff <= 2) Then
                     Msg_Eval_Help = ""
                 Else
@@ -39,7 +39,7 @@ Module EVALUATE
                 End If
 
             Case 300
-                gDiff = gSumRet - Val(frmEvaluate.DefInstance.lstTrail.Items(2).ToString)
+                gDiff = gSumRet - CSng(frmEvaluate.DefInstance.lstTrail.Items(2).ToString)
                 If (gDiff >= -3 And gDiff <= 3) Then
                     Msg_Eval_Help = ""
                 Else
@@ -50,7 +50,7 @@ Module EVALUATE
                 End If
 
             Case 450
-                gDiff = gSumRet - Val(frmEvaluate.DefInstance.lstTrail.Items(3).ToString)
+                gDiff = gSumRet - CSng(frmEvaluate.DefInstance.lstTrail.Items(3).ToString)
                 If (gDiff >= -4 And gDiff <= 4) Then
                     Msg_Eval_Help = ""
                 Else
@@ -674,7 +674,7 @@ Module EVALUATE
         ' index. When the comparison fails, both sides are marked.
         Select Case nPrePress
             Case 0
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst0.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst0.Items(nItems).ToString)
                 If fnCheck_VehSum_TraSum(nAdjPress, gDiff, nPrePress) = False Then
                     lst0Selected(nItems) = -1
                     lstTrailSelected(nItems) = -1 'Changed 20091012
@@ -682,28 +682,28 @@ Module EVALUATE
 
             Case 5
 
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst5.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst5.Items(nItems).ToString)
                 If fnCheck_VehSum_TraSum(nAdjPress, gDiff, nPrePress) = False Then
                     lst5Selected(nItems) = -1
                     lstTrailSelected(nItems) = -1 'Changed 20091012
                 End If
 
             Case 10
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst10.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst10.Items(nItems).ToString)
                 If fnCheck_VehSum_TraSum(nAdjPress, gDiff, nPrePress) = False Then
                     lst10Selected(nItems) = -1
                     lstTrailSelected(nItems) = -1 'Changed 20091012
                 End If
 
             Case 20
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst20.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst20.Items(nItems).ToString)
                 If fnCheck_VehSum_TraSum(nAdjPress, gDiff, nPrePress) = False Then
                     lst20Selected(nItems) = -1
                     lstTrailSelected(nItems) = -1 'Changed 20091012
                 End If
 
             Case 30
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst30.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst30.Items(nItems).ToString)
                 If fnCheck_VehSum_TraSum(nAdjPress, gDiff, nPrePress) = False Then
                     lst30Selected(nItems) = -1
                     lstTrailSelected(nItems) = -1 'Changed 20091012
@@ -711,7 +711,7 @@ Module EVALUATE
                 End If
 
             Case 40
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst40.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst40.Items(nItems).ToString)
                 If fnCheck_VehSum_TraSum(nAdjPress, gDiff, nPrePress) = False Then
                     lst40Selected(nItems) = -1
                     lstTrailSelected(nItems) = -1 'Changed 20091012
@@ -719,7 +719,7 @@ Module EVALUATE
 
             Case 50
 
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst50.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst50.Items(nItems).ToString)
                 If fnCheck_VehSum_TraSum(nAdjPress, gDiff, nPrePress) = False Then
                     lst50Selected(nItems) = -1
                     lstTrailSelected(nItems) = -1 'Changed 20091012
@@ -727,7 +727,7 @@ Module EVALUATE
                 End If
 
             Case 60
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst60.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst60.Items(nItems).ToString)
                 If fnCheck_VehSum_TraSum(nAdjPress, gDiff, nPrePress) = False Then
                     lst60Selected(nItems) = -1
                     lstTrailSelected(nItems) = -1 'Changed 20091012
@@ -842,7 +842,7 @@ Module EVALUATE
                 ' 0 kPa case, which reads the list, steps back by one. Both branches flag
                 ' lstTrailSelected at nItems - 1.
                 nItems = nItems - 1
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lstTrail.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lstTrail.Items(nItems).ToString)
                 If fnGetTb_Law_Limit(nAdjPress, (gDiff), (nLaw)) = False Then
                     lstTrailSelected(nItems) = -1
                 End If
@@ -937,43 +937,43 @@ Module EVALUATE
 
         Select Case nPrePress
             Case 0
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst0.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst0.Items(nItems).ToString)
 
                 If fnGetTb_Law_Limit((nAdjPress), (gDiff), (nLaw)) = False Then
                     lst0Selected(nItems) = -1
                 End If
             Case 5
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst5.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst5.Items(nItems).ToString)
                 If fnGetTb_Law_Limit((nAdjPress), (gDiff), (nLaw)) = False Then
                     lst5Selected(nItems) = -1
                 End If
             Case 10
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst10.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst10.Items(nItems).ToString)
                 If fnGetTb_Law_Limit((nAdjPress), (gDiff), (nLaw)) = False Then
                     lst10Selected(nItems) = -1
                 End If
             Case 20
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst20.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst20.Items(nItems).ToString)
                 If fnGetTb_Law_Limit((nAdjPress), (gDiff), (nLaw)) = False Then
                     lst20Selected(nItems) = -1
                 End If
             Case 30
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst30.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst30.Items(nItems).ToString)
                 If fnGetTb_Law_Limit((nAdjPress), (gDiff), (nLaw)) = False Then
                     lst30Selected(nItems) = -1
                 End If
             Case 40
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst40.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst40.Items(nItems).ToString)
                 If fnGetTb_Law_Limit((nAdjPress), (gDiff), (nLaw)) = False Then
                     lst40Selected(nItems) = -1
                 End If
             Case 50
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst50.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst50.Items(nItems).ToString)
                 If fnGetTb_Law_Limit((nAdjPress), (gDiff), (nLaw)) = False Then
                     lst50Selected(nItems) = -1
                 End If
             Case 60
-                gDiff = CSng(Val(frmEvaluate.DefInstance.lst60.Items(nItems).ToString))
+                gDiff = CSng(frmEvaluate.DefInstance.lst60.Items(nItems).ToString)
                 If fnGetTb_Law_Limit((nAdjPress), (gDiff), (nLaw)) = False Then
                     lst60Selected(nItems) = -1
                 End If
@@ -1236,13 +1236,12 @@ Module EVALUATE
                     frmEvaluate.DefInstance.lblMessage1.Text = ""
                 Else
                     Call subCheck_listval_Tra(nAdjPress, nPrePress)
-                    ' This tests the label text left from before this run, not the Msg_Eval just
-                    ' built.
-                    If Len(Trim(frmEvaluate.DefInstance.lblMessage1.Text)) > 1 Then
+                    ' The message built by this run decides, not the label text left from before.
+                    If Len(Trim(Msg_Eval)) > 1 Then
                         frmEvaluate.DefInstance.lblMessage1.Text = Msg_Eval
                     Else
-                        ' The second check at 450 kPa runs only when the label was empty, and adds
-                        ' its flags to those already set.
+                        ' The second check at 450 kPa runs only when the first gave no message, and
+                        ' adds its flags to those already set.
                         Call subCheck_listval_Tra(450, (nPrePress))
                         If Msg_Eval = "" Then
                             Select Case Trim(frmEvaluate.DefInstance.lstAdjPress.Text)
@@ -1255,6 +1254,7 @@ Module EVALUATE
                                 Case "450"
                                     Msg_Eval = globarrstrInfoTexts(255) & " (" & globarrstrInfoTexts(63) & " " & globarrstrInfoTexts(45) & ")."
                             End Select
+                            frmEvaluate.DefInstance.lblMessage1.Text = Msg_Eval
 
                         Else
                             frmEvaluate.DefInstance.lblMessage1.Text = Msg_Eval
@@ -1265,7 +1265,7 @@ Module EVALUATE
             Else
                 If arrgSumRet_100_Tra = 0 And arrgSumRet_450_Tra = 0 Then
                     Call subCheck_listval_Veh_PrePress(nAdjPress)
-                    If Len(Trim(frmEvaluate.DefInstance.lblMessage1.Text)) > 1 Then
+                    If Len(Trim(Msg_Eval)) > 1 Then
                         frmEvaluate.DefInstance.lblMessage1.Text = Msg_Eval
                     Else
                         Call subCheck_listval_Veh_PrePress(450)
@@ -1281,6 +1281,7 @@ Module EVALUATE
                                 Case "450"
                                     Msg_Eval = globarrstrInfoTexts(255) & " (" & globarrstrInfoTexts(63) & " " & globarrstrInfoTexts(45) & ")."
                             End Select
+                            frmEvaluate.DefInstance.lblMessage1.Text = Msg_Eval
 
                         Else
                             frmEvaluate.DefInstance.lblMessage1.Text = Msg_Eval
@@ -1434,7 +1435,7 @@ Module EVALUATE
         ' The trailer value at this pressure must pass the law limit before any search starts.
         ' Msg_Eval is put back to its saved value on both paths, so the limit lookup leaves the
         ' message as it was.
-        If fnGetTb_Law_Limit(nAdjPress, CSng(Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString)), (nLaw)) = True Then
+        If fnGetTb_Law_Limit(nAdjPress, CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString), (nLaw)) = True Then
             Msg_Eval = Msg_Eval_Save
         Else
 
@@ -1454,7 +1455,7 @@ Module EVALUATE
             ' Example: vehicle 4.30 minus trailer 3.10 is 1.20, which becomes 1. With nFind 2 that
             ' counts as a hit. A difference of 1.50 becomes 2 and misses, and -0.40 becomes 0 and
             ' still hits.
-            nPrePressDiff = CShort(Val(frmEvaluate.DefInstance.lst60.Items(nIndex).ToString) - Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
+            nPrePressDiff = CShort(CSng(frmEvaluate.DefInstance.lst60.Items(nIndex).ToString) - CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
             If nPrePressDiff >= 0 And nPrePressDiff < nFind Then
                 nPrePressFind = 60
 
@@ -1465,7 +1466,7 @@ Module EVALUATE
         End If
 
         If lst50Selected(nIndex) = 0 And lst50Selected(3) = 0 Then
-            nPrePressDiff = CShort(Val(frmEvaluate.DefInstance.lst50.Items(nIndex).ToString) - Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
+            nPrePressDiff = CShort(CSng(frmEvaluate.DefInstance.lst50.Items(nIndex).ToString) - CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
             If nPrePressDiff >= 0 And nPrePressDiff < nFind Then
                 nPrePressFind = 50
 
@@ -1475,7 +1476,7 @@ Module EVALUATE
             End If
         End If
         If lst40Selected(nIndex) = 0 And lst40Selected(3) = 0 Then
-            nPrePressDiff = CShort(Val(frmEvaluate.DefInstance.lst40.Items(nIndex).ToString) - Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
+            nPrePressDiff = CShort(CSng(frmEvaluate.DefInstance.lst40.Items(nIndex).ToString) - CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
             If nPrePressDiff >= 0 And nPrePressDiff < nFind Then
                 nPrePressFind = 40
                 Call subFixDialog(nPrePressFind, nAdjPress)
@@ -1483,7 +1484,7 @@ Module EVALUATE
             End If
         End If
         If lst30Selected(nIndex) = 0 And lst30Selected(3) = 0 Then
-            nPrePressDiff = CShort(Val(frmEvaluate.DefInstance.lst30.Items(nIndex).ToString) - Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
+            nPrePressDiff = CShort(CSng(frmEvaluate.DefInstance.lst30.Items(nIndex).ToString) - CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
             If nPrePressDiff >= 0 And nPrePressDiff < nFind Then
                 nPrePressFind = 30
                 Call subFixDialog(nPrePressFind, nAdjPress)
@@ -1491,7 +1492,7 @@ Module EVALUATE
             End If
         End If
         If lst20Selected(nIndex) = 0 And lst20Selected(3) = 0 Then
-            nPrePressDiff = CShort(Val(frmEvaluate.DefInstance.lst20.Items(nIndex).ToString) - Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
+            nPrePressDiff = CShort(CSng(frmEvaluate.DefInstance.lst20.Items(nIndex).ToString) - CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
             If nPrePressDiff >= 0 And nPrePressDiff < nFind Then
                 nPrePressFind = 20
                 Call subFixDialog(nPrePressFind, nAdjPress)
@@ -1501,7 +1502,7 @@ Module EVALUATE
 
 
         If lst10Selected(nIndex) = 0 And lst10Selected(3) = 0 Then
-            nPrePressDiff = CShort(Val(frmEvaluate.DefInstance.lst10.Items(nIndex).ToString) - Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
+            nPrePressDiff = CShort(CSng(frmEvaluate.DefInstance.lst10.Items(nIndex).ToString) - CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
             If nPrePressDiff >= 0 And nPrePressDiff < nFind Then
                 nPrePressFind = 10
                 Call subFixDialog(nPrePressFind, nAdjPress)
@@ -1509,7 +1510,7 @@ Module EVALUATE
             End If
         End If
         If lst5Selected(nIndex) = 0 And lst5Selected(3) = 0 Then
-            nPrePressDiff = CShort(Val(frmEvaluate.DefInstance.lst5.Items(nIndex).ToString) - Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
+            nPrePressDiff = CShort(CSng(frmEvaluate.DefInstance.lst5.Items(nIndex).ToString) - CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
             If nPrePressDiff >= 0 And nPrePressDiff < nFind Then
 
                 nPrePressFind = 5
@@ -1518,7 +1519,7 @@ Module EVALUATE
             End If
         End If
         If lst0Selected(nIndex) = 0 And lst0Selected(3) = 0 Then
-            nPrePressDiff = CShort(Val(frmEvaluate.DefInstance.lst0.Items(nIndex).ToString) - Val(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
+            nPrePressDiff = CShort(CSng(frmEvaluate.DefInstance.lst0.Items(nIndex).ToString) - CSng(frmEvaluate.DefInstance.lstTrail.Items(nIndex).ToString))
             ' Math.Abs(...) >= 0 is true for every value, so at 0 kPa only the upper bound
             ' applies. A negative difference such as -3 is also accepted here, while the higher
             ' pre-pressures reject it.
