@@ -25,6 +25,8 @@ Module GRAPH
 		
 		Dim g As System.Drawing.Graphics = frmGraph.DefInstance.Panel1.CreateGraphics()
 		g.DrawLine(myPen, x1, y1, x2, y2)
+		g.Dispose()
+		myPen.Dispose()
 		
 	End Sub
 	
