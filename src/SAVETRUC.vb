@@ -20,8 +20,8 @@ Module SAVETRUC
 		strDescription = "                    "
 		System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 		If frmTruckSave.DefInstance.lblRegNo.Enabled Then
-			' Only a completely empty box is rejected; a box with only spaces passes.
-			If frmTruckSave.DefInstance.tbRegNo.Text = "" Then
+			' An empty box, or one with only spaces, is rejected.
+			If Trim(frmTruckSave.DefInstance.tbRegNo.Text) = "" Then
 				' No registration number entered - tell the user and go back.
 				System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 				System.Windows.Forms.MessageBox.Show(globarrstrInfoTexts(187), " ", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Asterisk)
@@ -32,7 +32,7 @@ Module SAVETRUC
 			Else
 				' Do save truck
 				' Put key in right format
-				strVehKey = RSet(UCase(frmTruckSave.DefInstance.tbRegNo.Text), Len(strVehKey))
+				strVehKey = RSet(Trim(UCase(frmTruckSave.DefInstance.tbRegNo.Text)), Len(strVehKey))
 				strDescription = RSet(UCase(frmTruckSave.DefInstance.tbDescrip.Text), Len(strDescription))
 				' Write the vehicle on disk
 				strBlanks = "VEH"
@@ -106,9 +106,9 @@ Module SAVETRUC
 			End If
 		End If
 		If frmTruckSave.DefInstance.lblRegNoTra.Enabled Then
-			' When this is empty the truck, if checked, has already been saved, so the next Save
-			' click reports the truck record as existing.
-			If frmTruckSave.DefInstance.tbRegNoTra.Text = "" Then
+			' When this is empty or only spaces the truck, if checked, has already been saved, so
+			' the next Save click reports the truck record as existing.
+			If Trim(frmTruckSave.DefInstance.tbRegNoTra.Text) = "" Then
 				System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 				System.Windows.Forms.MessageBox.Show(globarrstrInfoTexts(187), " ", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Asterisk)
 				frmTruckSave.DefInstance.tbRegNoTra.Focus()
