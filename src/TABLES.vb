@@ -482,6 +482,10 @@ Module TABLES
 				frmVehAxle.DefInstance.tbNewAxle.Focus()
 				frmVehAxle.DefInstance.Show()
 
+			Else
+				TBCloseVehicle_Driver()
+				Cursor.Current = Cursors.Default
+
 			End If
 		Else
 
@@ -1327,7 +1331,7 @@ FileError:
 			End
 		End If
 
-		If frmTabVehicle.DefInstance.lstLever.SelectedIndex < 0 Then
+		If frmTabVehicle.DefInstance.lstBrDiam.SelectedIndex < 0 Then
 			MessageBox.Show(globarrstrInfoTexts(183),
 			  " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
 			Cursor.Current = Cursors.Default
