@@ -35,9 +35,9 @@ Module TRAILER
         End If
         az = frmWeightTra.DefInstance.tbWeight.Text
         If IsNumeric(az) Then
-            ' CShort rounds a decimal entry before the 1 to 100 test, while
+            ' A decimal entry is rounded before the 1 to 100 test, while
             ' subCont_Click_frmWeightTra stores the text unrounded through CSng.
-            If 1 <= CShort(az) And 100 >= CShort(az) Then
+            If 1 <= Math.Round(CDbl(az)) And 100 >= Math.Round(CDbl(az)) Then
                 fnCheckWeightTra = True
             Else
                 Msg = globarrstrInfoTexts(191) & sCR
@@ -528,6 +528,8 @@ Module TRAILER
                     TBClose_TyreTra()
                 End If
             End With
+        Else
+            TBClose_TyreTra()
         End If
     End Sub
     Public Sub subTimer1Event_Tra()
