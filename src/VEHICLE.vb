@@ -1164,12 +1164,14 @@ Module VEHICLE
 		Next 
 		
 		FileClose(nFilehandle)
+		Exit Sub
 L0: 
 		ERRdir = FileErrors(Err.Number)
 		Select Case ERRdir
 			Case 0
 				Resume
 		End Select
+		FileClose(nFilehandle)
 		nFilehandle = 0
 	End Sub
 	
@@ -1196,14 +1198,16 @@ L0:
 		Next 
 		
 		FileClose(nFilehandle)
-' This label is also reached after a normal FileClose, with Err.Number 0. When FileErrors returns
-' 0, Resume retries the statement that failed.
+		Exit Sub
+' This label is reached only when an error occurs. When FileErrors returns 0, Resume
+' retries the statement that failed.
 L0: 
 		ERRdir = FileErrors(Err.Number)
 		Select Case ERRdir
 			Case 0
 				Resume
 		End Select
+		FileClose(nFilehandle)
 		nFilehandle = 0
 	End Sub
 End Module
