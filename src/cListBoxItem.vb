@@ -100,13 +100,13 @@ Module UTIL
                 For mCounter = 0 To frmForm.Controls(nMainCounter).Controls.Count - 1      'Controls for GBox
                     If frmForm.Controls(nMainCounter).Controls(mCounter).Controls.Count > 0 Then
 
-                        For iCounter As Short = 0 To frmForm.Controls(nMainCounter).Controls(mCounter).Controls.Count
+                        For iCounter As Short = 0 To frmForm.Controls(nMainCounter).Controls(mCounter).Controls.Count - 1
                             If frmForm.Controls(nMainCounter).Controls(mCounter).Controls(iCounter).Controls.Count > 0 Then
 
-                                For jCounter As Short = 0 To frmForm.Controls(nMainCounter).Controls(mCounter).Controls(iCounter).Controls.Count
+                                For jCounter As Short = 0 To frmForm.Controls(nMainCounter).Controls(mCounter).Controls(iCounter).Controls.Count - 1
                                     If frmForm.Controls(nMainCounter).Controls(mCounter).Controls(iCounter).Controls(jCounter).Controls.Count > 0 Then
 
-                                        For kCounter As Short = 0 To frmForm.Controls(nMainCounter).Controls(mCounter).Controls(iCounter).Controls(jCounter).Controls.Count
+                                        For kCounter As Short = 0 To frmForm.Controls(nMainCounter).Controls(mCounter).Controls(iCounter).Controls(jCounter).Controls.Count - 1
 
                                             ' A button always gets bold Microsoft Sans Serif at
                                             ' its size times d, whatever its earlier style.
