@@ -150,6 +150,8 @@ Friend Class clsPrint
             TextSize = Canvas.MeasureString(Text, MyFont, 1000)
             XPosText = XPosText + TextSize.Width
         End If
+        MyFont.Dispose()
+        aBrush.Dispose()
     End Sub
     ''' <summary>
     ''' dashStyle 2 gives dashes, 3 dots and 4 dash-dot. Any other value, including the 0 and 1 that
@@ -168,6 +170,7 @@ Friend Class clsPrint
         End If
         ' Line coordinates are relative to the margins, the same as text positions.
         graObj.DrawLine(MyPen, m_LeftMargin + x1, m_TopMargin + y1, m_LeftMargin + x2, m_TopMargin + y2)
+        MyPen.Dispose()
 
 
     End Sub
@@ -452,10 +455,13 @@ Friend Class clsPrint
             MyPrintPreviewDialog.Document = pDocument
             subReadyPreview(MyPrintPreviewDialog)
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
 
 
         End If
 
+        printer.Dispose()
+        pDocument.Dispose()
     End Sub
 
     ''' <summary>
@@ -723,7 +729,10 @@ Friend Class clsPrint
             MyPrintPreviewDialog.Document = pDocument
             subReadyPreview(MyPrintPreviewDialog)
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
+        printer.Dispose()
+        pDocument.Dispose()
     End Sub
 	''' <summary>
 	''' Renders page 3, the specification sheet. The text cursor is reset to the top left first
@@ -1892,6 +1901,7 @@ Friend Class clsPrint
 
             'Check that the line don't go outside the graph
             If y2 < -65 * 20 Then
+                If y1 <= -65 * 20 Then GoTo NoMore
                 ' A retardation above 65 would run past the top of the Y axis, which DrawPic2
                 ' draws 1300/3 units high, so the segment is cut where it crosses 65. sngM is the
                 ' negated slope in retardation per kPa. Example: 50 at 200 kPa and 80 at 300 kPa
@@ -2179,7 +2189,7 @@ NoMore:
         PrintText(fontName, fontSize, True, True, "", graObj)
 
         use_width = 550
-        XPosText = ((use_width / 5) * 1) - graObj.MeasureString(globarrstrInfoTexts(98), MyFont).Width
+        XPosText = ((use_width / 5) * 1) - graObj.MeasureString(globarrstrInfoTexts(27), MyFont).Width
         PrintText(fontName, fontSize, False, False, globarrstrInfoTexts(27), graObj)
 
         XPosText = ((use_width / 5) * 2) - graObj.MeasureString(globarrstrInfoTexts(23) & " :", MyFont).Width
@@ -2263,7 +2273,7 @@ NoMore:
         PrintText(fontName, fontSize, True, True, "", graObj)
  
         usewidth = 550
-        XPosText = ((usewidth / 4) * 1) - graObj.MeasureString(globarrstrInfoTexts(98), MyFont).Width
+        XPosText = ((usewidth / 4) * 1) - graObj.MeasureString(globarrstrInfoTexts(27), MyFont).Width
         PrintText(fontName, fontSize, False, False, globarrstrInfoTexts(27), graObj)
 
         XPosText = ((usewidth / 4) * 2) - graObj.MeasureString(globarrstrInfoTexts(56) & " :", MyFont).Width
