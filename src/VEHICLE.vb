@@ -210,11 +210,12 @@ Module VEHICLE
 			System.IO.Directory.CreateDirectory(file_path)
 		End If
 		
-		' OpenSubKey returns Nothing when the key is missing, and the next line then throws, so
-		' the key must exist.
+		' If the key is missing, OpenSubKey returns Nothing and sCurrentLang is left as it is.
 		regVar = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\torronix\Toolbox\Settings", False)
-		sCurrentLang = regVar.GetValue("Language")
-		regVar.Close()
+		If regVar IsNot Nothing Then
+			sCurrentLang = regVar.GetValue("Language")
+			regVar.Close()
+		End If
 		
 		System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 		If fnInitiateProgram() = True Then

@@ -158,11 +158,12 @@ Friend Class frmBromSta
             IO.Directory.CreateDirectory(file_path)
         End If
 
-        ' If the key is missing, OpenSubKey returns Nothing and the next line throws inside the
-        ' constructor, so the form is never created.
+        ' If the key is missing, OpenSubKey returns Nothing and sCurrentLang is left as it is.
         f_obj = Registry.LocalMachine.OpenSubKey("Software\torronix\Toolbox\Settings", False)
-        sCurrentLang = f_obj.GetValue("Language")
-        f_obj.Close() 'Close the Registry Key
+        If f_obj IsNot Nothing Then
+            sCurrentLang = f_obj.GetValue("Language")
+            f_obj.Close() 'Close the Registry Key
+        End If
         '-----------------------------------------------
 
         '+++++++++++++++++++++++++++++++++++++++++++++++
