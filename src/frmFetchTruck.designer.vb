@@ -92,7 +92,7 @@ Partial Class frmFetchTruck
 		Me.lstDescrip.Location = New System.Drawing.Point(23, 52)
 		Me.lstDescrip.Name = "lstDescrip"
 		Me.lstDescrip.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.lstDescrip.Size = New System.Drawing.Size(270, 72)
+		Me.lstDescrip.Size = New System.Drawing.Size(246, 72)
 		Me.lstDescrip.TabIndex = 8
 		Me.lblRegNo.BackColor = System.Drawing.SystemColors.Window
 		Me.lblRegNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
