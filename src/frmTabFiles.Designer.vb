@@ -103,7 +103,7 @@ Partial Friend Class frmTabFiles
         Me.lstDescrip.Location = New System.Drawing.Point(8, 55)
         Me.lstDescrip.Name = "lstDescrip"
         Me.lstDescrip.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lstDescrip.Size = New System.Drawing.Size(249, 100)
+        Me.lstDescrip.Size = New System.Drawing.Size(209, 100)
         Me.lstDescrip.TabIndex = 12
         '
         'lblDescrip
