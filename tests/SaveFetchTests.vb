@@ -104,6 +104,8 @@ Public Class SaveFetchTests
         EnterVehicle("city", "4x2", {0, 2}, {0, 0}, "18")
         Assert.Equal({globarrstrInfoTexts(187)}, Save("", "No number", Nothing, Nothing))
         Dim form As frmTruckSave = frmTruckSave.DefInstance
+        form.tbRegNo.Text = "   "
+        Assert.Equal({globarrstrInfoTexts(187)}, Answering(Sub() form.cmdSave.PerformClick()))
         Assert.True(form.Visible)
         Assert.Null(FilesRow(".VEH"))
 

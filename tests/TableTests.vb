@@ -136,6 +136,8 @@ Public Class TableTests
         Assert.NotEqual(-1, RowOf(columns, "front", "front axle 9 t", "24", "140", "430"))
 
         VehicleBrakes("city", "4x2")
+        Choose(form.lstLever, 0)
+        Assert.Equal({globarrstrInfoTexts(183)}, Answering(Sub() form.cmdDelete.PerformClick()))
         Choose(form.lstBrDiam, RowOf(columns, "front", "front axle 9 t", "24", "140", "430"))
         form.cmdDelete.PerformClick()
         Assert.Equal("front axle 9 t", frmDelVehBrake.DefInstance.lblAxleTerm.Text)
@@ -229,7 +231,7 @@ Public Class TableTests
     End Sub
 
     <Fact>
-    Public Sub AddWithAnEmptyOrNonNumericFieldShowsItsMessageAndAddsNothing()
+    Public Sub AddWithAnEmptyNonNumericOrTooLargeFieldShowsItsMessageAndAddsNothing()
         Dim product As frmVehProduct = Products()
         product.tbNewProd.Text = ""
         AssertRefused(product.cmdAdd, globarrstrInfoTexts(171), product.lstProd, Sub() Products())
@@ -238,6 +240,9 @@ Public Class TableTests
         axle.tbNewAxle.Text = "8x4"
         axle.tbNewAxleNo.Text = "four"
         AssertRefused(axle.cmdAdd, globarrstrInfoTexts(159), axle.lstAxleNo, Sub() Axles())
+        axle.tbNewAxle.Text = "8x4"
+        axle.tbNewAxleNo.Text = "99999999999"
+        AssertRefused(axle.cmdAdd, globarrstrInfoTexts(157) & " 8", axle.lstAxleNo, Sub() Axles())
 
         Dim brake As frmTabVehicle = VehicleBrakes("city", "4x2")
         brake.tbType.Text = "front"
