@@ -193,27 +193,9 @@ Public Class SaveFetchTests
         Assert.True(main.Visible)
     End Sub
 
-    ''' <summary>Runs xdotool with the given arguments on the tests' display and returns its lines.</summary>
-    Private Shared Function XDoTool(ByVal arguments As String) As String()
-        Return Output("xdotool", arguments).Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
-    End Function
-
     <Fact>
     Public Sub ExitWithNothingEnteredEndsTheProgramAtOnce()
-        ' End would end the tests, so a second program is started and its Exit button clicked.
-        Dim exitButtons() As String = XDoTool("search --onlyvisible --name ^Exit$")
-        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(frmBromSta).Assembly.CodeBase).LocalPath & """") With {.UseShellExecute = False})
-        Try
-            For attempt As Integer = 1 To 30
-                Dim button As String = XDoTool("search --onlyvisible --name ^Exit$").Except(exitButtons).FirstOrDefault()
-                If button IsNot Nothing Then XDoTool("mousemove --window " & button & " 10 10 click 1")
-                If program.WaitForExit(1000) Then Exit For
-            Next
-            Assert.True(program.HasExited)
-            Assert.Equal(0, program.ExitCode)
-        Finally
-            If Not program.HasExited Then program.Kill()
-        End Try
+        Assert.Equal(0, SecondProgramExitCode())
     End Sub
 
     <Fact>

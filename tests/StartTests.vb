@@ -8,4 +8,15 @@ Public Class StartTests
         Assert.Equal("engGB", globstrISO939)
     End Sub
 
+    <Fact>
+    Public Sub StartWithoutTheHostsLanguageSettingShowsTheMainWindow()
+        Dim settings As String = "/etc/mono/registry/LocalMachine/software/torronix"
+        Directory.Move(settings, settings & ".away")
+        Try
+            Assert.Equal(0, SecondProgramExitCode())
+        Finally
+            Directory.Move(settings & ".away", settings)
+        End Try
+    End Sub
+
 End Class

@@ -129,6 +129,32 @@ Module TestSupport
         Return text
     End Function
 
+    ''' <summary>Runs xdotool with the given arguments on the tests' display and returns its lines.</summary>
+    Private Function XDoTool(ByVal arguments As String) As String()
+        Return Output("xdotool", arguments).Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>Starts the program a second time (End would end the tests), clicks Exit once its
+    ''' main window shows and returns its exit code; -1 when it ended before or did not end.</summary>
+    Public Function SecondProgramExitCode() As Integer
+        Dim exitButtons() As String = XDoTool("search --onlyvisible --name ^Exit$")
+        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(frmBromSta).Assembly.CodeBase).LocalPath & """") With {.UseShellExecute = False})
+        Dim clicked As Boolean = False
+        Try
+            For attempt As Integer = 1 To 30
+                Dim button As String = XDoTool("search --onlyvisible --name ^Exit$").Except(exitButtons).FirstOrDefault()
+                If button IsNot Nothing Then
+                    XDoTool("mousemove --window " & button & " 10 10 click 1")
+                    clicked = True
+                End If
+                If program.WaitForExit(1000) Then Return If(clicked, program.ExitCode, -1)
+            Next
+            Return -1
+        Finally
+            If Not program.HasExited Then program.Kill()
+        End Try
+    End Function
+
     ''' <summary>An answer for the printer dialog: presses its own OK button.</summary>
     Public Sub PressOK(ByVal dialog As Form)
         dialog.AcceptButton.PerformClick()
