@@ -241,7 +241,6 @@ Init_error:
 			Case Else
 				Msg = "Can't open Database " & sDataBase & " Errno  " & CStr(Err.Number)
 		End Select
-		Msg = Msg
 		MsgBox(Msg, MsgBoxStyle.Critical)
 		' Resume clears the error state before returning False.
 		Resume Leave
