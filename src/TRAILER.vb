@@ -37,14 +37,12 @@ Module TRAILER
         If IsNumeric(az) Then
             ' A decimal entry is rounded before the 1 to 100 test, while
             ' subCont_Click_frmWeightTra stores the text unrounded through CSng.
-            If 1 <= Math.Round(CDbl(az)) And 100 >= Math.Round(CDbl(az)) Then
+            If MIN_WEIGHT <= Math.Round(CDbl(az)) And MAX_WEIGHT >= Math.Round(CDbl(az)) Then
                 fnCheckWeightTra = True
             Else
                 Msg = globarrstrInfoTexts(191) & sCR
                 Msg = Msg & globarrstrInfoTexts(39) & Space(1)
-                ' The range in this message is built from the same literals as the test above, so
-                ' change both together.
-                Msg = Msg & 1 & "-" & 100 & Space(1) & globarrstrInfoTexts(40)
+                Msg = Msg & MIN_WEIGHT & "-" & MAX_WEIGHT & Space(1) & globarrstrInfoTexts(40)
                 MessageBox.Show(Msg, " ", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 frmWeightTra.DefInstance.tbWeight.Focus()
                 fnCheckWeightTra = False

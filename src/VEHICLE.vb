@@ -59,11 +59,11 @@ Module VEHICLE
 		If IsNumeric(varWeight) Then
 			' varWeight is a String. With Option Strict Off, each comparison converts it to
 			' Double, so "50" passes and "150" fails.
-			If varWeight >= 1 And varWeight <= 100 Then
+			If varWeight >= MIN_WEIGHT And varWeight <= MAX_WEIGHT Then
 			Else
 				Msg = globarrstrInfoTexts(191) & sMsg
 				Msg = Msg & globarrstrInfoTexts(39) & Space(1)
-				Msg = Msg & 1 & "-" & 100 & Space(1) & globarrstrInfoTexts(40)
+				Msg = Msg & MIN_WEIGHT & "-" & MAX_WEIGHT & Space(1) & globarrstrInfoTexts(40)
 				System.Windows.Forms.MessageBox.Show(Msg, " ", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Asterisk)
 				frmWeight.DefInstance.tbWeight.Focus()
 				fnCheckWeight = False
