@@ -708,11 +708,11 @@ Module CHANGE
 		'--------------------------------------------------------------------------------------------
 		'-- close
 		FileClose(nFileNum)
+		Exit Sub
 		'--------------------------------------------------------------------------------------------
 Main:
-		' This label is reached both from a raised error and by falling through after FileClose.
-		' Errors raised inside subReadVehicle or subReadTrailer also come here, because those
-		' readers have no handler of their own.
+		' This label is reached only from a raised error. Errors raised inside subReadVehicle or
+		' subReadTrailer also come here, because those readers have no handler of their own.
 		nResult = SAVETRUC.FileErrors(Err.Number)
 		If nResult <> 0 Then
 			FileClose(nFileNum)
